@@ -3,6 +3,7 @@ using Microsoft.VisualBasic.CompilerServices;
 using Microsoft.VisualBasic.Devices;
 using Microsoft.VisualBasic.MyServices;
 using System;
+using System.Diagnostics;
 using System.Globalization;
 using System.Windows.Forms;
 using DatabaseManager.My;
@@ -15,7 +16,7 @@ namespace DatabaseManager
 
             try
             {
-                if (DatabaseManager.My.MyProject.Application.CommandLineArgs.Count == 0)
+                if (DatabaseManager.My.MyProject.Application.CommandLineArgs.Count < 2)
                 {
                     if (CultureInfo.CurrentCulture.ToString().ToUpper().Substring(0, 2) == "ES")
                         Interaction.MsgBox("No se puede ejecutar la apliacación. Faltan parámetros");
@@ -24,8 +25,8 @@ namespace DatabaseManager
                     Application.Exit();
                     return;
                 }
-                // Index 1 is the server and index 0 the language, so at least two arguments are
-                // expected; a single argument throws here and the catch only shows the message.
+                // Index 1 is the server and index 0 the language; fewer than two arguments took the
+                // missing-parameters path above.
                 strServer = DatabaseManager.My.MyProject.Application.CommandLineArgs[1];
                 // Any language other than the exact string "English" switches the interface to
                 // Spanish.
@@ -103,10 +104,11 @@ namespace DatabaseManager
             }
             try
             {
-                // Shell waits for sqlcmd to exit and returns its exit code; 0 is treated as
-                // success. Quotes are stripped from the server name so it cannot close the -S
-                // argument early.
-                var result = Interaction.Shell("sqlcmd -S \"" + (strServer ?? "").Replace("\"", "") + "\" -i \"" + DatabaseManager.My.MyProject.Computer.FileSystem.CurrentDirectory + "\\restore.sql\"", AppWinStyle.Hide, true);
+                // sqlcmd runs hidden and is waited for; its exit code 0 is treated as success.
+                // Quotes are stripped from the server name so it cannot close the -S argument early.
+                var sqlcmd = Process.Start(new ProcessStartInfo("sqlcmd", "-S \"" + (strServer ?? "").Replace("\"", "") + "\" -i \"" + DatabaseManager.My.MyProject.Computer.FileSystem.CurrentDirectory + "\\restore.sql\"") { WindowStyle = ProcessWindowStyle.Hidden, CreateNoWindow = true, UseShellExecute = false });
+                sqlcmd.WaitForExit();
+                var result = sqlcmd.ExitCode;
                 if (result == 0)
                 {
                     Interaction.MsgBox(eSuccess, MsgBoxStyle.OkOnly, "JaltaNo");
