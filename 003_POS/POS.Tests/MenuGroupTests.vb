@@ -28,7 +28,7 @@ Public Class MenuGroupTests
         AddGroup("Hidden", 1, False)
         AddGroup("First", 1, True)
         Dim groups = New tblGroupTableAdapter().GetData()
-        Assert.Equal({"First", "Second"}, groups.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("groupName"))))
+        Assert.Equal({"First", "Second"}, Values(Of String)(groups, "groupName"))
         Assert.IsType(Of Decimal)(groups.Rows(0)("groupID"))
         Assert.True(CBool(groups.Rows(0)("visible")))
     End Sub
@@ -71,7 +71,7 @@ Public Class MenuGroupTests
         Dim added = groups.Rows.Add(Nothing, "Added", 5D, Nothing, Nothing, True, Nothing)
         Assert.Equal(3, adapter.Update(groups))
         Assert.Equal(CDec(Execute("SELECT groupID FROM tblGroup WHERE groupName = @p0", "Added")), added("groupID"))
-        Assert.Equal({"Changed", "Added"}, adapter.GetData().Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("groupName"))))
+        Assert.Equal({"Changed", "Added"}, Values(Of String)(adapter.GetData(), "groupName"))
     End Sub
 
 End Class

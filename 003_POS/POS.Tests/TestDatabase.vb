@@ -18,6 +18,11 @@ Friend Module TestDatabase
         Next
     End Sub
 
+    ''' <summary>The values of one column of a filled table, in row order.</summary>
+    Friend Function Values(Of T)(ByVal table As DataTable, ByVal column As String) As T()
+        Return table.Rows.Cast(Of DataRow)().Select(Function(r) CType(r(column), T)).ToArray()
+    End Function
+
     ''' <summary>Runs one statement with the values as @p0, @p1, ... and returns its first value.</summary>
     Friend Function Execute(ByVal sql As String, ParamArray values() As Object) As Object
         Using db As New SqlConnection(ConnectionString), command As New SqlCommand(sql, db)

@@ -190,7 +190,6 @@ sealed class Session(TcpClient client, string dataFolder)
         if (verb == "SET") { t.Done(done, More, 0, 0); return; }
         using var command = db.CreateCommand();
         command.CommandText = TSql.ToSqlite(statement);
-        if (Environment.GetEnvironmentVariable("TDS_TRACE") != null) Console.WriteLine(command.CommandText);
         foreach (var (name, value) in parameters)
             command.Parameters.AddWithValue(name, ToSqlite(value));
         using var reader = command.ExecuteReader();
@@ -207,8 +206,9 @@ sealed class Session(TcpClient client, string dataFolder)
             reader.GetValues(row);
             rows.Add(row);
         }
+        var schema = reader.GetSchemaTable();
         var columns = Enumerable.Range(0, reader.FieldCount)
-            .Select(i => Column.Of(reader.GetName(i), reader.GetDataTypeName(i), rows.Select(row => row[i]))).ToList();
+            .Select(i => Column.Of(reader.GetName(i), DeclaredType(schema.Rows[i]) ?? reader.GetDataTypeName(i), rows.Select(row => row[i]))).ToList();
         t.U8(0x81).U16(columns.Count);
         foreach (var c in columns) c.WriteMetadata(t);
         foreach (var row in rows)
@@ -217,6 +217,17 @@ sealed class Session(TcpClient client, string dataFolder)
             for (int i = 0; i < columns.Count; i++) columns[i].WriteValue(t, row[i]);
         }
         t.Done(done, More | Count, 0xC1, rows.Count);
+    }
+
+    /// <summary>The whole declared type, such as decimal(18, 2), of a result column read from a table.</summary>
+    string DeclaredType(System.Data.DataRow column)
+    {
+        if (column["BaseTableName"] is not string table || table.Length == 0) return null;
+        using var pragma = db.CreateCommand();
+        pragma.CommandText = "SELECT type FROM pragma_table_info($table) WHERE name = $column COLLATE NOCASE";
+        pragma.Parameters.AddWithValue("$table", table);
+        pragma.Parameters.AddWithValue("$column", column["BaseColumnName"]);
+        return pragma.ExecuteScalar() as string;
     }
 
     static object ToSqlite(object value) => value switch
