@@ -6,7 +6,7 @@ set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build POSSuite.slnx
 work=$(mktemp -d)
-Xvfb :87 -screen 0 1024x768x24 -nolisten tcp >/dev/null 2>&1 &
+Xvfb :87 -screen 0 1024x768x24 -nolisten tcp -noreset >/dev/null 2>&1 &
 xvfb=$!
 dotnet stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll 14333 "$work/data" &
 server=$!
