@@ -148,15 +148,20 @@ sealed class Session(TcpClient client, string dataFolder)
         string procedure = nameLength == 0xFFFF ? (r.U16() == 10 ? "sp_executesql" : "?") : r.Text(nameLength);
         r.U16();
         var values = new List<(string Name, object Value)>();
-        while (r.Position < data.Length)
+        try
         {
-            string name = r.Text(r.U8());
-            r.U8();
-            values.Add((name, r.TypedValue()));
+            while (r.Position < data.Length)
+            {
+                string name = r.Text(r.U8());
+                r.U8();
+                values.Add((name, r.TypedValue()));
+            }
+            if (!procedure.Equals("sp_executesql", StringComparison.OrdinalIgnoreCase) || values.Count == 0)
+                throw new InvalidOperationException("Could not find stored procedure '" + procedure + "'.");
         }
-        if (!procedure.Equals("sp_executesql", StringComparison.OrdinalIgnoreCase) || values.Count == 0)
+        catch (InvalidOperationException ex)
         {
-            Send(new Tokens().Error("Could not find stored procedure '" + procedure + "'.").Done(0xFE, Error, 0, 0));
+            Send(new Tokens().Error(ex.Message).Done(0xFE, Error, 0, 0));
             return;
         }
         Execute((string)values[0].Value, values.Skip(2).ToList(), true);
