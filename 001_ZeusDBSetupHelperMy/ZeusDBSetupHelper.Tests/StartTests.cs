@@ -17,7 +17,7 @@ namespace ZeusDBSetupHelper.Tests
 
             public bool SingleInstance => IsSingleInstance;
             public bool VisualStyles => EnableVisualStyles;
-            public ShutdownMode Shutdown => ShutdownStyle;
+            public ShutdownMode ShutdownWhen => ShutdownStyle;
         }
 
         [Fact]
@@ -31,7 +31,7 @@ namespace ZeusDBSetupHelper.Tests
             Assert.True(start.SingleInstance);
             Assert.True(start.VisualStyles);
             Assert.True(start.SaveMySettingsOnExit);
-            Assert.Equal(ShutdownMode.AfterMainFormCloses, start.Shutdown);
+            Assert.Equal(ShutdownMode.AfterMainFormCloses, start.ShutdownWhen);
             main.Dispose();
             Assert.NotSame(main, MyProject.Forms.frmMain);
         }

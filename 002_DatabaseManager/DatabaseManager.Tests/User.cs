@@ -3,6 +3,7 @@ using System.Collections.Generic;
 using System.Collections.ObjectModel;
 using System.Data.SqlClient;
 using System.IO;
+using System.Linq;
 using System.Reflection;
 using System.Windows.Forms;
 using Microsoft.VisualBasic.ApplicationServices;
@@ -43,7 +44,7 @@ namespace DatabaseManager.Tests
 
         private void Answer(object sender, EventArgs e)
         {
-            foreach (Form open in System.Linq.Enumerable.ToList(System.Linq.Enumerable.Cast<Form>(Application.OpenForms)))
+            foreach (Form open in Application.OpenForms.Cast<Form>().ToList())
             {
                 var text = open.GetType().GetField("msgbox_text", BindingFlags.Instance | BindingFlags.NonPublic);
                 if (text != null && open.Visible)

@@ -27,7 +27,7 @@ while (true)
 /// <summary>One client connection: its packets, its SQLite connection and its last identity.</summary>
 sealed class Session(TcpClient client, string dataFolder)
 {
-    static readonly byte[] Collation = { 0x09, 0x04, 0xD0, 0x00, 0x34 };
+    public static readonly byte[] Collation = { 0x09, 0x04, 0xD0, 0x00, 0x34 };
     const byte More = 0x01, Error = 0x02, Count = 0x10;
     readonly NetworkStream stream = client.GetStream();
     SqliteConnection db;
@@ -57,15 +57,13 @@ sealed class Session(TcpClient client, string dataFolder)
     (byte, byte[])? ReadMessage()
     {
         var message = new MemoryStream();
-        byte type = 0;
         while (true)
         {
             var header = ReadExactly(8);
             if (header == null) return null;
-            type = header[0];
             int length = header[2] << 8 | header[3];
             message.Write(ReadExactly(length - 8) ?? throw new IOException());
-            if ((header[1] & 0x01) != 0) return (type, message.ToArray());
+            if ((header[1] & 0x01) != 0) return (header[0], message.ToArray());
         }
     }
 
@@ -81,7 +79,7 @@ sealed class Session(TcpClient client, string dataFolder)
         return buffer;
     }
 
-    void Send(Tokens tokens, byte type = 0x04)
+    void Send(Tokens tokens)
     {
         var data = tokens.ToArray();
         int offset = 0, id = 1;
@@ -90,7 +88,7 @@ sealed class Session(TcpClient client, string dataFolder)
             int chunk = Math.Min(packetSize - 8, data.Length - offset);
             bool last = offset + chunk == data.Length;
             var packet = new byte[chunk + 8];
-            packet[0] = type;
+            packet[0] = 0x04;
             packet[1] = (byte)(last ? 1 : 0);
             packet[2] = (byte)(packet.Length >> 8);
             packet[3] = (byte)packet.Length;
@@ -200,8 +198,8 @@ sealed class Session(TcpClient client, string dataFolder)
         using var reader = command.ExecuteReader();
         if (reader.FieldCount == 0)
         {
-            ushort command_ = verb switch { "INSERT" => 0xC3, "DELETE" => 0xC4, "UPDATE" => 0xC5, _ => 0 };
-            t.Done(done, (byte)(More | (command_ != 0 ? Count : 0)), command_, command_ != 0 ? Math.Max(reader.RecordsAffected, 0) : 0);
+            ushort curcmd = verb switch { "INSERT" => 0xC3, "DELETE" => 0xC4, "UPDATE" => 0xC5, _ => 0 };
+            t.Done(done, curcmd != 0 ? (byte)(More | Count) : More, curcmd, curcmd != 0 ? Math.Max(reader.RecordsAffected, 0) : 0);
             return;
         }
         var rows = new List<object[]>();
@@ -322,7 +320,7 @@ sealed class Column
             case 'F': t.U8(0x6D).U8(8); break;
             case 'D': t.U8(0x6F).U8(8); break;
             case 'M': t.U8(0x6C).U8(17).U8(Precision).U8(Scale); break;
-            case 'S': t.U8(0xE7).U16(Max ? 0xFFFF : 8000).Bytes([0x09, 0x04, 0xD0, 0x00, 0x34]); break;
+            case 'S': t.U8(0xE7).U16(Max ? 0xFFFF : 8000).Bytes(Session.Collation); break;
             default: t.U8(0xA5).U16(Max ? 0xFFFF : 8000); break;
         }
         t.BVarChar(Name);
@@ -393,9 +391,7 @@ static class TSql
             }
             if (c is '\'' or '[' or '"')
             {
-                char close = c == '[' ? ']' : c;
-                int end = batch.IndexOf(close, i + 1);
-                if (end < 0) end = batch.Length - 1;
+                int end = Closing(batch, i);
                 current.Append(batch, i, end - i + 1);
                 i = end;
                 continue;
@@ -417,8 +413,7 @@ static class TSql
                 continue;   // N'...' is a plain literal to SQLite
             if (c is '\'' or '[')
             {
-                int end = statement.IndexOf(c == '[' ? ']' : '\'', i + 1);
-                if (end < 0) end = statement.Length - 1;
+                int end = Closing(statement, i);
                 sql.Append(statement, i, end - i + 1);
                 i = end;
                 continue;
@@ -448,6 +443,13 @@ static class TSql
         return sql.Remove(column.Index, column.Length).Insert(column.Index, id + column.Groups[2].Value)
             + $";\nCREATE TRIGGER [{name.Trim('[', ']')}_identity] AFTER INSERT ON {name} WHEN NEW.{id} IS NULL"
             + $" BEGIN UPDATE {name} SET {id} = NEW.rowid WHERE rowid = NEW.rowid; END";
+    }
+
+    /// <summary>Where the literal or [name] opened at i closes (the last character when it never does).</summary>
+    static int Closing(string s, int i)
+    {
+        int end = s.IndexOf(s[i] == '[' ? ']' : s[i], i + 1);
+        return end < 0 ? s.Length - 1 : end;
     }
 
     static bool IsWordChar(char c) => char.IsLetterOrDigit(c) || c == '_' || c == '@';
