@@ -14,5 +14,5 @@ server=$!
 trap 'kill $xvfb $server 2>/dev/null || true; rm -rf "$work"' EXIT
 export DISPLAY=:87 MONO_IOMAP=all LANG=en_US.UTF-8 PATH="$PWD/stubs/sqlcmd:$PATH" SQLSERVER_STANDIN_DATA="$work/data" XDG_DESKTOP_DIR="$work"
 for _ in $(seq 100); do [ -e /tmp/.X11-unix/X87 ] && (exec 3<>/dev/tcp/127.0.0.1/14333) 2>/dev/null && break; sleep 0.1; done
-sqlcmd -S 127.0.0.1,14333 -d POSDATABASE.MDF -i 003_POS/src/POSDATABASE.sql
+sqlcmd -b -S 127.0.0.1,14333 -d POSDATABASE.MDF -i 003_POS/src/POSDATABASE.sql
 dotnet test POSSuite.slnx --no-build -m:1

@@ -104,9 +104,11 @@ namespace DatabaseManager
             }
             try
             {
-                // sqlcmd runs hidden and is waited for; its exit code 0 is treated as success.
+                // sqlcmd runs hidden and is waited for; its exit code 0 is treated as success. -b
+                // makes an error in the script, such as a failed RESTORE, end sqlcmd with exit code
+                // 1; without it sqlcmd exits 0 after errors.
                 // Quotes are stripped from the server name so it cannot close the -S argument early.
-                var sqlcmd = Process.Start(new ProcessStartInfo("sqlcmd", "-S \"" + (strServer ?? "").Replace("\"", "") + "\" -i \"" + DatabaseManager.My.MyProject.Computer.FileSystem.CurrentDirectory + "\\restore.sql\"") { WindowStyle = ProcessWindowStyle.Hidden, CreateNoWindow = true, UseShellExecute = false });
+                var sqlcmd = Process.Start(new ProcessStartInfo("sqlcmd", "-b -S \"" + (strServer ?? "").Replace("\"", "") + "\" -i \"" + DatabaseManager.My.MyProject.Computer.FileSystem.CurrentDirectory + "\\restore.sql\"") { WindowStyle = ProcessWindowStyle.Hidden, CreateNoWindow = true, UseShellExecute = false });
                 sqlcmd.WaitForExit();
                 var result = sqlcmd.ExitCode;
                 if (result == 0)

@@ -1,8 +1,10 @@
 // Stand-in for SQL Server's sqlcmd tool, which can't be had on this machine. Run through the
 // script "sqlcmd" beside this file, with this folder on PATH:
-//   sqlcmd -S server[,port] [-d database] -i file
-// It sends each batch of the file (batches end at GO lines) to the server over SqlClient,
-// prints the server's messages and errors, and exits 0 when every batch succeeded, else 1.
+//   sqlcmd -S server[,port] [-d database] [-b] -i file
+// It sends each batch of the file (batches end at GO lines) to the server over SqlClient and
+// prints the server's messages and errors. As sqlcmd does, it exits 1 when it can't connect or
+// read the file; an error in a batch makes it stop and exit 1 only with -b, else it goes on and
+// exits 0.
 using System;
 using System.Collections.Generic;
 using System.Data.SqlClient;
@@ -15,6 +17,7 @@ static class Program
     static int Main(string[] args)
     {
         string server = null, database = "master", input = null;
+        bool abortOnError = Array.IndexOf(args, "-b") >= 0;
         for (int i = 0; i + 1 < args.Length; i++)
         {
             switch (args[i])
@@ -26,11 +29,10 @@ static class Program
         }
         if (server == null || input == null)
         {
-            Console.Error.WriteLine("usage: sqlcmd -S server[,port] [-d database] -i file");
+            Console.Error.WriteLine("usage: sqlcmd -S server[,port] [-d database] [-b] -i file");
             return 1;
         }
         if (!File.Exists(input) && File.Exists(input.Replace('\\', '/'))) input = input.Replace('\\', '/');
-        bool ok = true;
         try
         {
             var connection = new SqlConnectionStringBuilder { DataSource = server, InitialCatalog = database, UserID = "sa", Password = "sqlcmd", Pooling = false };
@@ -49,7 +51,7 @@ static class Program
                     {
                         foreach (SqlError error in ex.Errors)
                             Console.Error.WriteLine("Msg {0}, Level {1}, State {2}, Server {3}, Line {4}\n{5}", error.Number, error.Class, error.State, error.Server, error.LineNumber, error.Message);
-                        ok = false;
+                        if (abortOnError) return 1;
                     }
                 }
             }
@@ -59,7 +61,7 @@ static class Program
             Console.Error.WriteLine(ex.Message);
             return 1;
         }
-        return ok ? 0 : 1;
+        return 0;
     }
 
     static IEnumerable<string> Batches(string script)
