@@ -1,7 +1,4 @@
 using Microsoft.VisualBasic;
-using Microsoft.VisualBasic.CompilerServices;
-using Microsoft.VisualBasic.Devices;
-using Microsoft.VisualBasic.MyServices;
 using System;
 using System.Diagnostics;
 using System.Globalization;
@@ -16,7 +13,7 @@ namespace DatabaseManager
 
             try
             {
-                if (DatabaseManager.My.MyProject.Application.CommandLineArgs.Count < 2)
+                if (MyProject.Application.CommandLineArgs.Count < 2)
                 {
                     if (CultureInfo.CurrentCulture.ToString().ToUpper().Substring(0, 2) == "ES")
                         Interaction.MsgBox("No se puede ejecutar la apliacación. Faltan parámetros");
@@ -27,10 +24,10 @@ namespace DatabaseManager
                 }
                 // Index 1 is the server and index 0 the language; fewer than two arguments took the
                 // missing-parameters path above.
-                strServer = DatabaseManager.My.MyProject.Application.CommandLineArgs[1];
+                strServer = MyProject.Application.CommandLineArgs[1];
                 // Any language other than the exact string "English" switches the interface to
                 // Spanish.
-                if (DatabaseManager.My.MyProject.Application.CommandLineArgs[0] != "English")
+                if (MyProject.Application.CommandLineArgs[0] != "English")
                 {
                     Text = "JaltaNo";
                     TabPageRestore.Text = "Restaurar Base de Datos";
@@ -56,7 +53,7 @@ namespace DatabaseManager
             strSQLRestore = strSQLRestore + "GO";
             // The file is overwritten each time and written to the current directory, the same
             // place RunRestoreDB reads it from.
-            DatabaseManager.My.MyProject.Computer.FileSystem.WriteAllText(DatabaseManager.My.MyProject.Computer.FileSystem.CurrentDirectory + "\\\\restore.sql", strSQLRestore, false);
+            MyProject.Computer.FileSystem.WriteAllText(MyProject.Computer.FileSystem.CurrentDirectory + "\\restore.sql", strSQLRestore, false);
         }
 
         private void btnOpenFile_Click(object sender, EventArgs e)
@@ -92,7 +89,7 @@ namespace DatabaseManager
 
             string eSuccess;
             string eFail;
-            if (DatabaseManager.My.MyProject.Application.CommandLineArgs[0] == "English")
+            if (MyProject.Application.CommandLineArgs[0] == "English")
             {
                 eSuccess = "Database restore completed successfuly.";
                 eFail = "Database restore failed.";
@@ -108,7 +105,7 @@ namespace DatabaseManager
                 // makes an error in the script, such as a failed RESTORE, end sqlcmd with exit code
                 // 1; without it sqlcmd exits 0 after errors.
                 // Quotes are stripped from the server name so it cannot close the -S argument early.
-                var sqlcmd = Process.Start(new ProcessStartInfo("sqlcmd", "-b -S \"" + (strServer ?? "").Replace("\"", "") + "\" -i \"" + DatabaseManager.My.MyProject.Computer.FileSystem.CurrentDirectory + "\\restore.sql\"") { WindowStyle = ProcessWindowStyle.Hidden, CreateNoWindow = true, UseShellExecute = false });
+                var sqlcmd = Process.Start(new ProcessStartInfo("sqlcmd", "-b -S \"" + (strServer ?? "").Replace("\"", "") + "\" -i \"" + MyProject.Computer.FileSystem.CurrentDirectory + "\\restore.sql\"") { WindowStyle = ProcessWindowStyle.Hidden, CreateNoWindow = true, UseShellExecute = false });
                 sqlcmd.WaitForExit();
                 var result = sqlcmd.ExitCode;
                 if (result == 0)
