@@ -27,7 +27,7 @@ namespace ZeusDBSetupHelper.My {
 
         [global::System.Diagnostics.DebuggerStepThroughAttribute]
         protected override void OnCreateMainForm() {
-            this.MainForm = (global::System.Windows.Forms.Form)global::ZeusDBSetupHelper.My.MyProject.Forms.frmMain;
+            this.MainForm = global::ZeusDBSetupHelper.My.MyProject.Forms.frmMain;
         }
     }
 }
