@@ -1,7 +1,3 @@
-Imports System.ComponentModel
-Imports System.Runtime.Serialization
-Imports System.ServiceModel
-
 Namespace MW
     
     ''' <summary>
